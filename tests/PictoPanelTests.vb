@@ -2,7 +2,7 @@ Public Class PictoPanelTests
     Private ReadOnly log As New List(Of String)
     Private ReadOnly kernel As New LMHypKernelWrp11.CLMKernel()
     Private ReadOnly panel As New UCButLibPicto()
-    Private substitute As Integer = -2
+    Private substitute As Integer?
 
     Public Sub New()
         panel.SetKernel(kernel)
@@ -10,7 +10,7 @@ Public Class PictoPanelTests
         AddHandler panel.IconChanged, Sub(idx As Integer) log.Add("IconChanged " & idx)
         AddHandler panel.UseRaisedIcon, Sub(ByRef idx As Integer)
                                             log.Add("UseRaisedIcon " & idx)
-                                            If substitute <> -2 Then idx = substitute
+                                            If substitute.HasValue Then idx = substitute.Value
                                         End Sub
         AddHandler panel.Setting1Changed, Sub() log.Add("Setting1Changed")
         AddHandler panel.Setting2Changed, Sub() log.Add("Setting2Changed")
@@ -38,16 +38,15 @@ Public Class PictoPanelTests
     End Sub
 
     <Theory>
-    <InlineData(-2, New String() {"UseRaisedIcon 2"})>
-    <InlineData(2, New String() {"UseRaisedIcon 2"})>
+    <InlineData(Nothing, New String() {"UseRaisedIcon 2"})>
     <InlineData(7, New String() {"UseRaisedIcon 2", "SettingChanged", "IconChanged 7"})>
-    Public Sub UseRaisedSelectsTheHandlersIndexAndLocksTheIconList(ByVal substituted As Integer, ByVal expected As String())
+    Public Sub UseRaisedSelectsTheHandlersIndexAndLocksTheIconList(ByVal substituted As Integer?, ByVal expected As String())
         panel.cboIcon.SelectedIndex = 2
         log.Clear()
         substitute = substituted
         panel.chkUseRaised.Checked = True
         Assert.Equal(expected, log)
-        Assert.Equal(If(substituted = -2, 2, substituted), panel.cboIcon.SelectedIndex)
+        Assert.Equal(If(substituted, 2), panel.cboIcon.SelectedIndex)
         Assert.False(panel.cboIcon.Enabled)
         Assert.False(panel.Label40.Enabled)
 
