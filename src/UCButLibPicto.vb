@@ -102,6 +102,7 @@ Public Class UCButLibPicto
 
         ' The 30 px offset keeps the text clear of the 22 px preview drawn at X+2.
         g.DrawString(CStr(cboIcon.Items(e.Index)), cboIcon.Font, brush, e.Bounds.X + 30, e.Bounds.Y + 7)
+        If Me.Enabled = False Then brush.Dispose()
 
         Try
             ' Previews are matched by position, so ImageListPicto must keep one image per cboIcon
