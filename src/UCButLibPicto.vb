@@ -71,7 +71,7 @@ Public Class UCButLibPicto
         RaiseEvent EndPalette1Changed()
     End Sub
 
-    Private Sub UcLibColorCombo2_PaletteChanged() Handles UcLibColorCombo2.EndPaletteChanged
+    Private Sub UcLibColorCombo2_EndPaletteChanged() Handles UcLibColorCombo2.EndPaletteChanged
         RaiseEvent EndPalette2Changed()
     End Sub
 

@@ -60,11 +60,7 @@ Public Class UCButLibStandard
     Private Sub UcLibColorCombo1_EndPaletteChanged() Handles UcLibColorCombo1.EndPaletteChanged
         RaiseEvent EndPalette1Changed()
     End Sub
-    ''' <summary>
-    ''' Despite its name, this handler forwards UcLibColorCombo2.EndPaletteChanged as
-    ''' EndPalette2Changed.
-    ''' </summary>
-    Private Sub UcLibColorCombo2_PaletteChanged() Handles UcLibColorCombo2.EndPaletteChanged
+    Private Sub UcLibColorCombo2_EndPaletteChanged() Handles UcLibColorCombo2.EndPaletteChanged
         RaiseEvent EndPalette2Changed()
     End Sub
 
