@@ -126,13 +126,13 @@ Public Class UCButLibPicto
 
     Private Sub chkUseRaised_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkUseRaised.CheckedChanged
         If Me.chkUseRaised.Checked Then
-            Dim eff As Integer = Me.cboIcon.SelectedIndex
+            Dim idx As Integer = Me.cboIcon.SelectedIndex
 
             ' Handlers may replace the index through ByRef. Writing it back raises
             ' SelectedIndexChanged, and so SettingChanged and IconChanged, only when the value
             ' differs from the current selection.
-            RaiseEvent UseRaisedIcon(eff)
-            Me.cboIcon.SelectedIndex = eff
+            RaiseEvent UseRaisedIcon(idx)
+            Me.cboIcon.SelectedIndex = idx
             Me.cboIcon.Enabled = False
             Me.Label40.Enabled = False
         Else
