@@ -107,7 +107,7 @@ Public Class UCButLibPicto
         Try
             ' Previews are matched by position, so ImageListPicto must keep one image per cboIcon
             ' item in the same order (18 of each). A missing image leaves the row as text only.
-            g.DrawImage(ImageListPicto.Images(e.Index), e.Bounds.X + 2, e.Bounds.Y + 1 + 1, 22, 22)
+            g.DrawImage(ImageListPicto.Images(e.Index), e.Bounds.X + 2, e.Bounds.Y + 2, 22, 22)
 
         Catch
         End Try
